@@ -14,9 +14,6 @@ Public Class downloadForm
         startButton.Enabled = False
         downloadProgressBar.Value = 0
 
-        'Cancel any async downloading process.
-        webClient.CancelAsync()
-
         'Check what comprimised service this form is downloading the scanner for.
         Select Case homeForm.downloadURLString
             Case "Spybot" 'Spybot-S&D was comprimised.
@@ -31,6 +28,10 @@ Public Class downloadForm
             Case Else
                 Exit Select
         End Select
+
+        'Cancel any async downloading process. This comes after the deletion: a cancelled WebClient
+        'deletes its unfinished file itself, and the deletion would then find none.
+        webClient.CancelAsync()
 
         'Sets the forms dialog result to Cancel and closes the form.
         Me.DialogResult = DialogResult.Cancel
@@ -68,7 +69,7 @@ Public Class downloadForm
     Private Sub spybotBackgroundWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles spybotBackgroundWorker.DoWork
 
         'Downloads the actual Spybot-S&D executable file from the internet.
-        webClient.DownloadFile("http://spybot-download.net/spybotsd162.exe", "C:\spybot.exe")
+        webClient.DownloadFile("http://spybot-download.net/spybotsd162.exe", "C:\Spybot.exe")
 
     End Sub
 
