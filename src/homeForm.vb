@@ -178,12 +178,12 @@ Public Class homeForm
     End Sub
 
     Private Sub WebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsiteToolStripMenuItem.Click
-        ' The Website menu item is disabled in the designer, so this runs only once it is enabled.
+        ' The Website menu item is disabled in the designer; the Extras tab's Click Here button runs this.
         Process.Start("http://www.homepage.example/")
     End Sub
 
   
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-
+        WebsiteToolStripMenuItem_Click(sender, e)
     End Sub
 End Class

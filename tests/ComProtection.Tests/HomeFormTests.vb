@@ -137,4 +137,12 @@ Public Class HomeFormTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Extras_Click_Here_opens_the_website_as_the_Website_menu_item_does()
+        Using window As New MainWindow()
+            window.Home.TabControl1.SelectedTab = window.Home.extrasTabPage
+            Assert.Throws(Of Win32Exception)(Sub() window.Home.Button1.PerformClick())
+        End Using
+    End Sub
+
 End Class
