@@ -49,8 +49,12 @@ Friend Class MainWindow
                                End Sub
         AddHandler dialog.FormClosing, closing
         timer.Start()
-        open()
-        RemoveHandler dialog.FormClosing, closing
+        Try
+            open()
+        Finally
+            timer.Dispose()
+            RemoveHandler dialog.FormClosing, closing
+        End Try
         Return closed
     End Function
 
