@@ -14,24 +14,28 @@ Public Class downloadForm
         startButton.Enabled = False
         downloadProgressBar.Value = 0
 
-        'Check what comprimised service this form is downloading the scanner for.
-        Select Case homeForm.downloadURLString
-            Case "Spybot" 'Spybot-S&D was comprimised.
-                'Deletes the unfinished Spybot-S&D executable.
-                My.Computer.FileSystem.DeleteFile("C:\Spybot.exe")
-            Case "AVG" 'AVG Antivirus Free Edition was compromised.
-                'Deletes the unfinished AVG Antivirus Free Edition executable.
-                My.Computer.FileSystem.DeleteFile("C:\AVG 9.0.exe")
-            Case "Malwarebytes" 'Malwarebytes Antivirus was compromised.
-                'Deletes the unfinished Malwarebytes Antivirus executable.
-                My.Computer.FileSystem.DeleteFile("C:\malwarebytes.exe")
-            Case Else
-                Exit Select
-        End Select
-
-        'Cancel any async downloading process. This comes after the deletion: a cancelled WebClient
-        'deletes its unfinished file itself, and the deletion would then find none.
+        'Cancel any async downloading process.
         webClient.CancelAsync()
+
+        Try
+            'Check what comprimised service this form is downloading the scanner for.
+            Select Case homeForm.downloadURLString
+                Case "Spybot" 'Spybot-S&D was comprimised.
+                    'Deletes the unfinished Spybot-S&D executable.
+                    My.Computer.FileSystem.DeleteFile("C:\Spybot.exe")
+                Case "AVG" 'AVG Antivirus Free Edition was compromised.
+                    'Deletes the unfinished AVG Antivirus Free Edition executable.
+                    My.Computer.FileSystem.DeleteFile("C:\AVG 9.0.exe")
+                Case "Malwarebytes" 'Malwarebytes Antivirus was compromised.
+                    'Deletes the unfinished Malwarebytes Antivirus executable.
+                    My.Computer.FileSystem.DeleteFile("C:\malwarebytes.exe")
+                Case Else
+                    Exit Select
+            End Select
+        Catch ex As IOException
+            'There is no file, or the cancelled WebClient still holds it: a WebClient whose download
+            'is cancelled or fails deletes its unfinished file itself.
+        End Try
 
         'Sets the forms dialog result to Cancel and closes the form.
         Me.DialogResult = DialogResult.Cancel
@@ -87,6 +91,23 @@ Public Class downloadForm
 
     End Sub
 
+    Private Sub downloadBackgroundWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles spybotBackgroundWorker.RunWorkerCompleted, AVGBackgroundWorker.RunWorkerCompleted, malwarebytesBackgroundWorker.RunWorkerCompleted
+
+        'Stops the download Timer: the download has ended.
+        downloadTimer.Stop()
+
+        If e.Error Is Nothing Then
+            'Fills the downloadProgressBar and enables the startButton, whatever size the executable came in.
+            downloadProgressBar.Value = downloadProgressBar.Maximum
+            startButton.Enabled = True
+        Else
+            'Shows why the download failed.
+            Me.Text = "Download failed"
+            statusLabel.Text = e.Error.Message
+        End If
+
+    End Sub
+
     Private Sub downloadTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles downloadTimer.Tick
 
         Select Case homeForm.downloadURLString
@@ -97,7 +118,7 @@ Public Class downloadForm
                 'Updates the downloadProgressBar to show the progress of the download.
                 downloadProgressBar.Maximum = 16409960
                 If downloadedSpybot.Exists Then
-                    downloadProgressBar.Value = downloadedSpybot.Length.ToString
+                    downloadProgressBar.Value = Math.Min(downloadedSpybot.Length, downloadProgressBar.Maximum)
                 End If
 
                 'Enables the startButton when the download is complete.
@@ -112,7 +133,7 @@ Public Class downloadForm
                 'Updates the downloadProgressBar to show the progress of the download.
                 downloadProgressBar.Maximum = 1111640
                 If downloadedAVG.Exists Then
-                    downloadProgressBar.Value = downloadedAVG.Length.ToString
+                    downloadProgressBar.Value = Math.Min(downloadedAVG.Length, downloadProgressBar.Maximum)
                 End If
 
                 'Enables the startButton when the download is complete.
@@ -127,7 +148,7 @@ Public Class downloadForm
                 'Updates the downloadProgressBar to show the progress of the download.
                 downloadProgressBar.Maximum = 45100
                 If downloadedMalwarebytes.Exists Then
-                    downloadProgressBar.Value = downloadedMalwarebytes.Length.ToString
+                    downloadProgressBar.Value = Math.Min(downloadedMalwarebytes.Length, downloadProgressBar.Maximum)
                 End If
 
                 'Enables the startButton when the download is complete.

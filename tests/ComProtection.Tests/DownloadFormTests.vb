@@ -27,9 +27,9 @@ Public Class DownloadFormTests
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", port)
     End Sub
 
-    Private Shared Sub StartDownload(ByVal window As MainWindow)
-        window.Home.TabControl1.SelectedTab = window.Home.spybotTabPage
-        window.Home.downloadSBButton.PerformClick()
+    Private Shared Sub StartDownload(ByVal window As MainWindow, ByVal tab As TabPage, ByVal button As Button)
+        window.Home.TabControl1.SelectedTab = tab
+        button.PerformClick()
     End Sub
 
     <Fact>
@@ -37,7 +37,7 @@ Public Class DownloadFormTests
         Using window As New MainWindow()
             Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
             Dim progress, maximum As Integer
-            MainWindow.Modal(dialog, Sub() StartDownload(window), Function() dialog.startButton.Enabled,
+            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton), Function() dialog.startButton.Enabled,
                              Sub()
                                  progress = dialog.downloadProgressBar.Value
                                  maximum = dialog.downloadProgressBar.Maximum
@@ -54,7 +54,7 @@ Public Class DownloadFormTests
         Using window As New MainWindow()
             Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
             Dim length As Long
-            Assert.True(MainWindow.Modal(dialog, Sub() StartDownload(window), Function() File.Exists(Saved) AndAlso New FileInfo(Saved).Length > 0,
+            Assert.True(MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton), Function() File.Exists(Saved) AndAlso New FileInfo(Saved).Length > 0,
                                          Sub()
                                              length = New FileInfo(Saved).Length
                                              dialog.Cancel_Button.PerformClick()
@@ -65,10 +65,50 @@ Public Class DownloadFormTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Download_of_another_size_fills_the_bar_and_enables_Start()
+        'A newer Malwarebytes installer, larger than the size that downloadTimer_Tick expects.
+        Using installer As FileStream = File.Create(Path.Combine(folder, "downloadget.php"))
+            installer.SetLength(100000)
+        End Using
+        Using window As New MainWindow()
+            Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
+            Dim full As Boolean
+            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.malwarebytesTabPage, window.Home.downloadMBButton),
+                             Function() dialog.startButton.Enabled,
+                             Sub() full = dialog.downloadProgressBar.Value = dialog.downloadProgressBar.Maximum)
+            Assert.True(dialog.startButton.Enabled)
+            Assert.True(full)
+            Assert.Equal(100000, New FileInfo("C:\malwarebytes.exe").Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Failed_download_stops_and_says_so_and_Cancel_closes()
+        'The stand-in server holds no AVG installer, and answers 404; the WebClient leaves no file.
+        Using window As New MainWindow()
+            Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
+            Dim title As String = Nothing, status As String = Nothing
+            Dim thrown As Exception = Nothing
+            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.AVGTabPage, window.Home.downloadAVGButton),
+                             Function() Not dialog.downloadTimer.Enabled,
+                             Sub()
+                                 title = dialog.Text
+                                 status = dialog.statusLabel.Text
+                                 thrown = Record.Exception(Sub() dialog.Cancel_Button.PerformClick())
+                             End Sub)
+            Assert.Equal("Download failed", title)
+            Assert.Contains("404", status)
+            Assert.Null(thrown)
+            Assert.Equal(DialogResult.Cancel, dialog.DialogResult)
+        End Using
+    End Sub
+
     Sub Dispose() Implements IDisposable.Dispose
         server.Kill()
         Directory.Delete(folder, True)
         File.Delete(Saved)
+        File.Delete("C:\malwarebytes.exe")
     End Sub
 
 End Class
