@@ -43,9 +43,17 @@ Public Class downloadForm
 
     End Sub
 
+    Private Sub downloadForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+
+        'Closing the form by its title bar before the download has ended cancels it, as the Cancel_Button does.
+        If Not startButton.Enabled AndAlso Me.Text <> "Cancelling..." Then Cancel_Button_Click(sender, e)
+
+    End Sub
+
     Private Sub downloadForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "Downloading..." 'Edits the title of the form.
+        startButton.Enabled = False 'Until this download has ended.
 
         'Check what comprimised service this form is downloading the scanner for.
         Select Case homeForm.downloadURLString

@@ -66,7 +66,21 @@ Public Class DownloadFormTests
     End Sub
 
     <Fact>
-    Sub Download_of_another_size_fills_the_bar_and_enables_Start()
+    Sub Closing_the_dialog_cancels_as_Cancel_does()
+        Using window As New MainWindow()
+            Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
+            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton),
+                             Function() File.Exists(Saved) AndAlso New FileInfo(Saved).Length > 0, Sub() dialog.Close())
+            Do While dialog.spybotBackgroundWorker.IsBusy
+                Application.DoEvents()
+            Loop
+            Assert.False(File.Exists(Saved))
+            Assert.False(dialog.startButton.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Download_of_another_size_fills_the_bar_and_enables_Start_until_the_next()
         'A newer Malwarebytes installer, larger than the size that downloadTimer_Tick expects.
         Using installer As FileStream = File.Create(Path.Combine(folder, "downloadget.php"))
             installer.SetLength(100000)
@@ -80,6 +94,13 @@ Public Class DownloadFormTests
             Assert.True(dialog.startButton.Enabled)
             Assert.True(full)
             Assert.Equal(100000, New FileInfo("C:\malwarebytes.exe").Length)
+
+            'The dialog closed after that download keeps its file; the next download starts with Start disabled.
+            Dim enabledAtStart As Boolean = True
+            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton),
+                             Function() True, Sub() enabledAtStart = dialog.startButton.Enabled)
+            Assert.False(enabledAtStart)
+            Assert.True(File.Exists("C:\malwarebytes.exe"))
         End Using
     End Sub
 
