@@ -27,8 +27,8 @@ Public Class DownloadFormTests
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", port)
     End Sub
 
-    Private Shared Sub StartDownload(ByVal window As MainWindow, ByVal tab As TabPage, ByVal button As Button)
-        window.Home.TabControl1.SelectedTab = tab
+    Private Shared Sub StartDownload(ByVal tab As TabPage, ByVal button As Button)
+        DirectCast(tab.Parent, TabControl).SelectedTab = tab
         button.PerformClick()
     End Sub
 
@@ -37,7 +37,7 @@ Public Class DownloadFormTests
         Using window As New MainWindow()
             Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
             Dim progress, maximum As Integer
-            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton), Function() dialog.startButton.Enabled,
+            MainWindow.Modal(dialog, Sub() StartDownload(window.Home.spybotTabPage, window.Home.downloadSBButton), Function() dialog.startButton.Enabled,
                              Sub()
                                  progress = dialog.downloadProgressBar.Value
                                  maximum = dialog.downloadProgressBar.Maximum
@@ -54,7 +54,7 @@ Public Class DownloadFormTests
         Using window As New MainWindow()
             Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
             Dim length As Long
-            Assert.True(MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton), Function() File.Exists(Saved) AndAlso New FileInfo(Saved).Length > 0,
+            Assert.True(MainWindow.Modal(dialog, Sub() StartDownload(window.Home.spybotTabPage, window.Home.downloadSBButton), Function() File.Exists(Saved) AndAlso New FileInfo(Saved).Length > 0,
                                          Sub()
                                              length = New FileInfo(Saved).Length
                                              dialog.Cancel_Button.PerformClick()
@@ -69,7 +69,7 @@ Public Class DownloadFormTests
     Sub Closing_the_dialog_cancels_as_Cancel_does()
         Using window As New MainWindow()
             Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
-            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton),
+            MainWindow.Modal(dialog, Sub() StartDownload(window.Home.spybotTabPage, window.Home.downloadSBButton),
                              Function() File.Exists(Saved) AndAlso New FileInfo(Saved).Length > 0, Sub() dialog.Close())
             Do While dialog.spybotBackgroundWorker.IsBusy
                 Application.DoEvents()
@@ -88,7 +88,7 @@ Public Class DownloadFormTests
         Using window As New MainWindow()
             Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
             Dim full As Boolean
-            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.malwarebytesTabPage, window.Home.downloadMBButton),
+            MainWindow.Modal(dialog, Sub() StartDownload(window.Home.malwarebytesTabPage, window.Home.downloadMBButton),
                              Function() dialog.startButton.Enabled,
                              Sub() full = dialog.downloadProgressBar.Value = dialog.downloadProgressBar.Maximum)
             Assert.True(dialog.startButton.Enabled)
@@ -97,7 +97,7 @@ Public Class DownloadFormTests
 
             'The dialog closed after that download keeps its file; the next download starts with Start disabled.
             Dim enabledAtStart As Boolean = True
-            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.spybotTabPage, window.Home.downloadSBButton),
+            MainWindow.Modal(dialog, Sub() StartDownload(window.Home.spybotTabPage, window.Home.downloadSBButton),
                              Function() True, Sub() enabledAtStart = dialog.startButton.Enabled)
             Assert.False(enabledAtStart)
             Assert.True(File.Exists("C:\malwarebytes.exe"))
@@ -111,7 +111,7 @@ Public Class DownloadFormTests
             Dim dialog As ComProtection.downloadForm = window.Forms.downloadForm
             Dim title As String = Nothing, status As String = Nothing
             Dim thrown As Exception = Nothing
-            MainWindow.Modal(dialog, Sub() StartDownload(window, window.Home.AVGTabPage, window.Home.downloadAVGButton),
+            MainWindow.Modal(dialog, Sub() StartDownload(window.Home.AVGTabPage, window.Home.downloadAVGButton),
                              Function() Not dialog.downloadTimer.Enabled,
                              Sub()
                                  title = dialog.Text
