@@ -19,7 +19,7 @@ Public Class downloadForm
 
         Try
             'Check what comprimised service this form is downloading the scanner for.
-            Select Case homeForm.downloadURLString
+            Select Case homeForm.downloadScannerString
                 Case "Spybot" 'Spybot-S&D was comprimised.
                     'Deletes the unfinished Spybot-S&D executable.
                     My.Computer.FileSystem.DeleteFile("C:\Spybot.exe")
@@ -56,7 +56,7 @@ Public Class downloadForm
         startButton.Enabled = False 'Until this download has ended.
 
         'Check what comprimised service this form is downloading the scanner for.
-        Select Case homeForm.downloadURLString
+        Select Case homeForm.downloadScannerString
             Case "Spybot" 'Spybot-S&D was compromised.
                 'Edits the status label and begins to download the Spybot-S&D scanner.
                 statusLabel.Text = "Downloading Spybot to C:\"
@@ -118,7 +118,7 @@ Public Class downloadForm
 
     Private Sub downloadTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles downloadTimer.Tick
 
-        Select Case homeForm.downloadURLString
+        Select Case homeForm.downloadScannerString
             Case "Spybot" 'Spybot-S&D was compromised.
                 'Determines that current downloading size of the Spybot-S&D executable.
                 Dim downloadedSpybot As New FileInfo("C:\Spybot.exe")
@@ -172,7 +172,7 @@ Public Class downloadForm
 
     Private Sub startButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startButton.Click
 
-        Select Case homeForm.downloadURLString
+        Select Case homeForm.downloadScannerString
             Case "Spybot" 'Spybot-S&D was compromised.
                 'Executes the downloaded Spybot-S&D scanner.
                 Process.Start("C:\Spybot.exe")

@@ -19,7 +19,7 @@ Public Class homeForm
     Dim MBAMBoolean As Boolean
     Dim msseBoolean As Boolean
 
-    Friend downloadURLString As String
+    Friend downloadScannerString As String
 
     ''' <summary>
     ''' Start buttons begin disabled in the designer and are enabled only here, when one of that
@@ -91,17 +91,17 @@ Public Class homeForm
 
     Private Sub downloadSBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles downloadSBButton.Click
         ' The key is set before the modal dialog opens, so it is in place while the dialog shows.
-        downloadURLString = "Spybot"
+        downloadScannerString = "Spybot"
         downloadForm.ShowDialog()
     End Sub
 
     Private Sub downloadAVGButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles downloadAVGButton.Click
-        downloadURLString = "AVG"
+        downloadScannerString = "AVG"
         downloadForm.ShowDialog()
     End Sub
 
     Private Sub downloadMBButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles downloadMBButton.Click
-        downloadURLString = "Malwarebytes"
+        downloadScannerString = "Malwarebytes"
         downloadForm.ShowDialog()
     End Sub
 
